@@ -64,4 +64,22 @@ Public Class Form1
         RichTextBox1.Text = RichTextBox1.Text + "<h1>your text here</h1>" + vbCrLf
 
     End Sub
+
+    Private Sub BoldToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles BoldToolStripMenuItem.Click
+
+        RichTextBox1.Text = RichTextBox1.Text + "<b>your text here</b>" + vbCrLf
+
+    End Sub
+
+    Private Sub Header2ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Header2ToolStripMenuItem.Click
+
+        RichTextBox1.Text = RichTextBox1.Text + "<h2>your text here</h2>" + vbCrLf
+
+    End Sub
+
+    Private Sub PictureToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles PictureToolStripMenuItem.Click
+
+        RichTextBox1.Text = RichTextBox1.Text + "<img src=""your picture here"">" + vbCrLf
+
+    End Sub
 End Class

@@ -91,7 +91,11 @@ Public Class Form1Tests
         Using form As New HTMLEditier.Form1()
             form.RichTextBox1.Text = "<p>hello</p>"
             form.Header1ToolStripMenuItem.PerformClick()
-            Assert.Equal("<p>hello</p><h1>your text here</h1>" + vbCrLf, form.RichTextBox1.Text)
+            form.BoldToolStripMenuItem.PerformClick()
+            form.Header2ToolStripMenuItem.PerformClick()
+            form.PictureToolStripMenuItem.PerformClick()
+            Assert.Equal("<p>hello</p><h1>your text here</h1>" + vbCrLf + "<b>your text here</b>" + vbCrLf +
+                         "<h2>your text here</h2>" + vbCrLf + "<img src=""your picture here"">" + vbCrLf, form.RichTextBox1.Text)
         End Using
     End Sub
 End Class
