@@ -34,9 +34,9 @@ Public Class Form1
             Return
         End If
         Dim writer As StreamWriter
-        ' ".html" is always added to the chosen name, so "page" saves as "page.html" and
-        ' "page.html" as "page.html.html".
-        writer = New StreamWriter(SaveFileDialog1.FileName + ".html")
+        ' ".html" is added unless the chosen name already ends in it, so "page" and "page.html"
+        ' both save as "page.html".
+        writer = New StreamWriter(If(SaveFileDialog1.FileName.EndsWith(".html", StringComparison.OrdinalIgnoreCase), SaveFileDialog1.FileName, SaveFileDialog1.FileName + ".html"))
         writer.Write(RichTextBox1.Text)
         ' Close flushes the buffered text; without it the file may stay empty.
         writer.Close()

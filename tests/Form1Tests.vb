@@ -36,8 +36,10 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub SaveWritesTheTextToTheChosenNamePlusHtml()
-        Dim page As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+    Public Sub SaveWritesTheTextToTheChosenNameEndingInHtml()
+        ' A folder of its own: Mono's dialog can stall making thumbnails of images it lists.
+        Dim folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
+        Dim page As String = Path.Combine(folder, "page")
         Using form As New HTMLEditier.Form1()
             form.Show()
             form.RichTextBox1.Text = "<p>hello</p>"
@@ -47,9 +49,13 @@ Public Class Form1Tests
             Assert.False(File.Exists(page + ".html"))
             AnswerDialog(True)
             form.SaveToolStripMenuItem.PerformClick()
+            form.SaveFileDialog1.FileName = page + "2.html"
+            AnswerDialog(True)
+            form.SaveToolStripMenuItem.PerformClick()
         End Using
         Assert.Equal("<p>hello</p>", File.ReadAllText(page + ".html"))
-        File.Delete(page + ".html")
+        Assert.Equal("<p>hello</p>", File.ReadAllText(page + "2.html"))
+        Directory.Delete(folder, True)
     End Sub
 
     <Fact>
